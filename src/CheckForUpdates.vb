@@ -72,6 +72,9 @@ Public Class CheckForUpdates
                     InfoContainer.Visible = True
                     My.Computer.FileSystem.DeleteFile("C:\Documents and Settings\Public\Maple Games\Colour Blocks\version.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
                 End If
+            Else
+                override = True
+                Me.Close()
             End If
         Catch ex As Exception
             MsgBox("It appears one or more issues have occurred when attempting to check for updates. This could be:" & vbLf & "Colour Blocks does not have access to your public folder;" & vbLf & "One or more URLs is not available." & vbLf & "Make sure a Public folder is available on your computer (In XP, 'C:\Documents and Settings\Public\'; In Vista/7, 'C\Users\Public\').", vbOKOnly + vbExclamation)
