@@ -60,7 +60,7 @@ Partial Class ArmourShop
         Me.ShopItem14.Rate = New Decimal(New Integer() {0, 0, 0, 0})
         Me.ShopItem14.Size = New System.Drawing.Size(120, 102)
         Me.ShopItem14.TabIndex = 15
-        Me.ShopItem14.Title = "Darkened Seaboots"
+        Me.ShopItem14.Title = "Darkened Sea Boots"
         '
         'ShopItem13
         '

@@ -8,7 +8,7 @@ Public Class NewGame
     Public newExperienceBar As New ExperienceBar
     Public InGameBlocks As New List(Of ColourBlock)
     Public newActionBar As New ActionBar
-    Public DeathTime As New Timer
+    Public WithEvents DeathTime As New Timer
     Public originalLocation As Point
     Public currentMousePoint As Point
     Public locationDifference_X As Integer
@@ -282,11 +282,10 @@ Public Class NewGame
             DeathTime.Interval = 7000
         End If
         DeathTime.Enabled = True
-        AddHandler DeathTime.Tick, AddressOf Me.DeathTimer
 
     End Sub
 
-    Sub DeathTimer()
+    Sub DeathTimer() Handles DeathTime.Tick
         ' Sets health straight to zero, then refreshes the stats bar so the change shows.
         MainForm.myHealthValue = 0
         newStats.UpdateValues()

@@ -23,6 +23,7 @@ Public Class StatsBar
             MainForm.GameTimer.Enabled = False                                                          'Pause the colour change timer
             MainForm.CountdownTimer.Enabled = False
             MainForm.DeathTimer.Enabled = False
+            NewGame.DeathTime.Enabled = False
             MainForm.MenuContainer.Enabled = True
 
             ' Fill makes the results panel cover the whole game area.
@@ -122,6 +123,7 @@ Public Class StatsBar
         MainForm.GameTimer.Enabled = False                                                          'Pause the colour change timer
         MainForm.CountdownTimer.Enabled = False
         MainForm.DeathTimer.Enabled = False
+        NewGame.DeathTime.Enabled = False
         MainForm.AccessControl.Controls.Remove(NewGame.newStats)                                    'Retrieves Reference from NewGame.vb and removes stats bar
         MainForm.AccessControl.Controls.Remove(NewGame.newExperienceBar)                            'Retrieves Reference from NewGame.vb and removes exp bar
         MainForm.AccessControl.Controls.Remove(NewGame.newActionBar)

@@ -66,12 +66,13 @@ Public Class StartTests
         game.myLevel = 7
         game.myCoins = 50
         game.myWeapon = "Laser Pistol"
+        game.myDefense = 9
         Forms.ConfirmReset.Show()
 
         AnswerNextMessageBox()
         Forms.ConfirmReset.btnYes.PerformClick()
 
-        Assert.Equal({1, 0}, {game.myLevel, game.myCoins})
+        Assert.Equal({1, 0, 0}, {game.myLevel, game.myCoins, game.myDefense})
         Assert.Equal("Pistol", game.myWeapon)
         Assert.Equal({"1", "0", "Pistol"}, {GetSetting("Colour Blocks", "Player", "myLevel"), GetSetting("Colour Blocks", "Player", "myCoins"), GetSetting("Colour Blocks", "Player", "myWeapon")})
         game.Close()
