@@ -127,6 +127,35 @@ Public Class MainForm
         ConfirmReset.ShowDialog()
     End Sub
 
+    Private Sub GameTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GameTimer.Tick
+        ' The new block's Load sets the next interval for the player's level.
+        NewGame.AddNewBlock()
+    End Sub
+
+    Private Sub DeathTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeathTimer.Tick
+        NewGame.AddDeathBlock()
+    End Sub
+
+    ''' <summary>
+    ''' Timed mode, once a second: counts down and ends the game at 00:00 as Stop does.
+    ''' </summary>
+    Private Sub CountdownTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CountdownTimer.Tick
+        If sec = 0 Then
+            min -= 1
+            sec = 59
+        Else
+            sec -= 1
+        End If
+        ' Whole minutes played since the time chosen in NewGame.
+        timeLasted = (NewGame.nupMinutes.Value * 60 + NewGame.nupSeconds.Value - (min * 60 + sec)) \ 60
+
+        NewGame.newExperienceBar.lblTimer.Text = min.ToString("00") & ":" & sec.ToString("00")
+
+        If min = 0 And sec = 0 Then
+            NewGame.newStats.btnStop.PerformClick()
+        End If
+    End Sub
+
     Public Sub SaveSettings()
         SaveSetting("Colour Blocks", "Player", "myDamage", myDamage)
         SaveSetting("Colour Blocks", "Player", "myLevel", myLevel)
@@ -178,6 +207,18 @@ Public Class MainForm
         myAccuracy = GetSetting("Colour Blocks", "Player", "myAccuracy", 0)
         myConsumableAmount = GetSetting("Colour Blocks", "Player", "myConsumableAmount", 0)
         myDefense = GetSetting("Colour Blocks", "Player", "myDefense", 0)
+
+        'Potions left at the last exit go back on the action bar, as Shop.ReplaceItems puts them there.
+        If myConsumableAmount > 0 Then
+            Shop.myItems.ItemName = myConsumable
+            Shop.myItems.CheckItem()
+            Shop.newAction.Image = Shop.myItems.Item.Image
+            Shop.newAction.HealthToRestore = Shop.myItems.Item.HealthToRestore
+            Shop.newAction.btnAction.Text = myConsumableAmount
+            Shop.newAction.btnAction.Enabled = True
+            NewGame.newActionBar.Controls.Clear()
+            NewGame.newActionBar.Controls.Add(Shop.newAction)
+        End If
 
         If My.Settings.ShowPatchNotes = True Then
             PatchNotes.Show()

@@ -26,6 +26,32 @@ Module Player
     End Sub
 
     ''' <summary>
+    ''' Opens the main window and starts a game from its New Game dialog, as the menu does.
+    ''' </summary>
+    Function StartGame(ByVal mode As String, Optional ByVal frequency As String = Nothing) As MainForm
+        Dim game = Forms.MainForm
+        game.Show()
+        Dim chooser As New Timer With {.Interval = 100}
+        AddHandler chooser.Tick, Sub()
+                                     chooser.Stop()
+                                     Forms.NewGame.cmbGameMode.SelectedItem = mode
+                                     Forms.NewGame.cbFrequency.SelectedItem = frequency
+                                     Forms.NewGame.btnStart.PerformClick()
+                                 End Sub
+        chooser.Start()
+        game.btnNewGame.PerformClick()
+        Return game
+    End Function
+
+    ''' <summary>
+    ''' Stops the game if it still runs, then closes the main window.
+    ''' </summary>
+    Sub QuitGame(ByVal game As MainForm)
+        Forms.NewGame.newStats.btnStop.PerformClick()
+        game.Close()
+    End Sub
+
+    ''' <summary>
     ''' Runs one tick of the timer's handlers, as the timer does when its interval has passed.
     ''' </summary>
     Sub Tick(ByVal timer As Timer)
