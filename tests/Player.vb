@@ -1,10 +1,8 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' What a player does that a test cannot do by clicking: answering a message box and waiting for
-''' a timer's tick.
+''' What a player does that a test reaches through helpers: starting and quitting a game from the
+''' menu, answering a message box and waiting for a timer's tick.
 ''' </summary>
 Module Player
 
