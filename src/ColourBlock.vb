@@ -282,12 +282,14 @@ Public Class ColourBlock
     End Sub
 
     ''' <summary>
-    ''' A disabled control gets no mouse presses, so no new firing can start while paused.
+    ''' A disabled control gets no mouse presses, so no new firing can start while paused. Firing
+    ''' that a press started stops too, since the MouseUp that would stop it may never come.
     ''' </summary>
     Public Sub PauseTimers()
         'Disable timers
         Me.Enabled = False
         DealingTimer.Enabled = False
+        DamageTimer.Enabled = False
     End Sub
     Public Sub PlayTimers()
         'Enable timers

@@ -159,6 +159,20 @@ Public Class GameTests
     End Sub
 
     <Fact>
+    Public Sub StopEndsTheFiringThatAPressOnABlockStarted()
+        Dim game = StartGame("Survival")
+        Tick(game.GameTimer)
+        Dim block = Forms.NewGame.InGameBlocks.Last()
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(block, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Assert.True(block.DamageTimer.Enabled)
+
+        Forms.NewGame.newStats.btnStop.PerformClick()
+
+        Assert.False(block.DamageTimer.Enabled)
+        game.Close()
+    End Sub
+
+    <Fact>
     Public Sub StopShowsTheSurvivalBonus()
         Dim game = StartGame("Survival")
         game.myLevel = 3
