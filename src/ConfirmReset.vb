@@ -71,6 +71,7 @@ Public Class ConfirmReset
         MainForm.myCriticalStrike = 0
         MainForm.myAccuracy = 0
         MainForm.myConsumableAmount = 0
+        NewGame.newActionBar.Controls.Clear()
         MainForm.myDefense = 0
 
         'Save

@@ -78,4 +78,23 @@ Public Class StartTests
         game.Close()
     End Sub
 
+    <Fact>
+    Public Sub ResetYesTakesThePotionOffTheActionBar()
+        Dim game = Forms.MainForm
+        game.Show()
+        game.myConsumable = "Potion"
+        game.myConsumableAmount = 1
+        game.Close()
+        game = Forms.MainForm
+        game.Show()
+        Assert.NotEmpty(Forms.NewGame.newActionBar.Controls)
+        Forms.ConfirmReset.Show()
+
+        AnswerNextMessageBox()
+        Forms.ConfirmReset.btnYes.PerformClick()
+
+        Assert.Empty(Forms.NewGame.newActionBar.Controls)
+        game.Close()
+    End Sub
+
 End Class
