@@ -3,7 +3,7 @@ Public Class CheckForUpdates
     Private Sub btnDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownload.Click
         Try
             If My.Computer.Info.OSFullName().Contains("Vista") Or My.Computer.Info.OSFullName().Contains("7") Then
-                My.Computer.Network.DownloadFile("http://updates.example/Blocks/url.txt", "C:\Users\Public\Maple Games\Colour Blocks\url.txt")
+                My.Computer.Network.DownloadFile("https://updates.example/Blocks/url.txt", "C:\Users\Public\Maple Games\Colour Blocks\url.txt")
                 Label2.Text = "Download will start soon..."
                 pbCheck.Visible = True
 
@@ -11,7 +11,7 @@ Public Class CheckForUpdates
 
                 My.Computer.FileSystem.DeleteFile("C:\Users\Public\Maple Games\Colour Blocks\url.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
             ElseIf My.Computer.Info.OSFullName().Contains("XP") Then
-                My.Computer.Network.DownloadFile("http://updates.example/Blocks/url.txt", "C:\Documents and Settings\Public\Maple Games\Colour Blocks\url.txt")
+                My.Computer.Network.DownloadFile("https://updates.example/Blocks/url.txt", "C:\Documents and Settings\Public\Maple Games\Colour Blocks\url.txt")
                 Label2.Text = "Download will start soon..."
                 pbCheck.Visible = True
 
@@ -48,7 +48,7 @@ Public Class CheckForUpdates
                 If ((My.Computer.FileSystem.DirectoryExists("C:\Users\Public\Maple Games\Colour Blocks\")) = False) Then
                     My.Computer.FileSystem.CreateDirectory("C:\Users\Public\Maple Games\Colour Blocks\")
                 End If
-                My.Computer.Network.DownloadFile("http://updates.example/Blocks/version.txt", "C:\Users\Public\Maple Games\Colour Blocks\version.txt")
+                My.Computer.Network.DownloadFile("https://updates.example/Blocks/version.txt", "C:\Users\Public\Maple Games\Colour Blocks\version.txt")
                 If My.Application.Info.Version.ToString = My.Computer.FileSystem.ReadAllText("C:\Users\Public\Maple Games\Colour Blocks\version.txt") Then
                     MsgBox("This game is up to date.")
                     My.Computer.FileSystem.DeleteFile("C:\Users\Public\Maple Games\Colour Blocks\version.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
@@ -62,7 +62,7 @@ Public Class CheckForUpdates
                 If ((My.Computer.FileSystem.DirectoryExists("C:\Documents and Settings\Public\Maple Games\Colour Blocks\")) = False) Then
                     My.Computer.FileSystem.CreateDirectory("C:\Documents and Settings\Public\Maple Games\Colour Blocks\")
                 End If
-                My.Computer.Network.DownloadFile("http://updates.example/Blocks/version.txt", "C:\Documents and Settings\Public\Maple Games\Colour Blocks\version.txt")
+                My.Computer.Network.DownloadFile("https://updates.example/Blocks/version.txt", "C:\Documents and Settings\Public\Maple Games\Colour Blocks\version.txt")
                 If My.Application.Info.Version.ToString = My.Computer.FileSystem.ReadAllText("C:\Documents and Settings\Public\Maple Games\Colour Blocks\version.txt") Then
                     MsgBox("This game is up to date.")
                     My.Computer.FileSystem.DeleteFile("C:\Documents and Settings\Public\Maple Games\Colour Blocks\version.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)

@@ -251,17 +251,17 @@ Public Class ColourBlock
         Dim hasteForHaste As Decimal
         Dim hastePercentage As Decimal
 
-        ' This runs on every block load and scales the shared myFireRate again each time, so the
-        ' reduction compounds. Haste 10 at level 5 gives 2.4 percent: 500 ms becomes 488, then
-        ' about 476.
+        ' Each block scales its own interval from the stored myFireRate, which stays as it is, so
+        ' haste applies once however many blocks load. Haste 10 at level 5 gives 2.4 percent:
+        ' 500 ms becomes 488.
         MainForm.hastePercent = MainForm.myHaste / MainForm.myLevel * 1.2
         hasteForHaste = MainForm.hastePercent / 100
         hastePercentage = 1 - hasteForHaste
-        MainForm.myFireRate = MainForm.myFireRate * hastePercentage
+        Dim fireRate As Integer = MainForm.myFireRate * hastePercentage
 
         ' Timer.Interval throws unless the value is at least 1, so the fire rate must stay
         ' positive.
-        DamageTimer.Interval = MainForm.myFireRate
+        DamageTimer.Interval = fireRate
 
         'Trigger timers
         DealingTimer.Enabled = True

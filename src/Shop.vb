@@ -326,11 +326,12 @@ Public Class Shop
 
     Private Sub btnPurchase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPurchase.Click
         ' The button text is the state. The first click asks for confirmation, the second buys,
-        ' and leaving the button resets it. These strings must match the ones set elsewhere
-        ' exactly.
+        ' and buying or leaving the button resets it, so each purchase is confirmed again. These
+        ' strings must match the ones set elsewhere exactly.
         If btnPurchase.Text = "Purchase" Then
             btnPurchase.Text = "Confirm?"
         ElseIf btnPurchase.Text = "Confirm?" Then
+            btnPurchase.Text = "Purchase"
             ReplaceItems()
         End If
     End Sub

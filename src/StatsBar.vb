@@ -5,7 +5,9 @@ Public Class StatsBar
 
         If MainForm.myHealthValue > MainForm.myHealthMax Then
             MainForm.myHealthValue = MainForm.myHealthMax
-        ElseIf MainForm.myHealthValue <= 0 Then
+        End If
+        ' A separate If, so health clamped above is still shown by the last branch.
+        If MainForm.myHealthValue <= 0 Then
             MainForm.AccessControl.Controls.Remove(NewGame.newStats)                                    'Retrieves Reference from NewGame.vb and removes stats bar
             MainForm.AccessControl.Controls.Remove(NewGame.newExperienceBar)                            'Retrieves Reference from NewGame.vb and removes exp bar
             MainForm.AccessControl.Controls.Remove(NewGame.newActionBar)
@@ -211,7 +213,7 @@ Public Class StatsBar
             MainForm.newResults.lblMode.Text = "Game Mode: Sudden Death"
             MainForm.newResults.lblModeBonus.Text = "Death Avoided: " & MainForm.deathAvoided
 
-            Dim CoinInc As Decimal = MainForm.deathAvoided * 2
+            Dim CoinInc As Decimal = MainForm.deathAvoided
             MainForm.newResults.lblPercent.Text = "Percentage Bonus: " & CoinInc * 10 & "%"
             ' The multiplier is 1 plus ten percent per death avoided. For example, 4 avoided gives
             ' a factor of 1.4.

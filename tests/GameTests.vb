@@ -4,6 +4,8 @@ Public Class GameTests
     Public Sub SurvivalTickAddsABlockAndTheLevelSetsTheNextInterval()
         Dim game = StartGame("Survival")
         game.myLevel = 3
+        game.myHaste = 10
+        game.myFireRate = 500
         Dim blocks = Forms.NewGame.InGameBlocks.Count
 
         Tick(game.GameTimer)
@@ -13,6 +15,10 @@ Public Class GameTests
         Assert.Contains(block, game.GameContainer.Controls.Cast(Of Control))
         Assert.NotEqual(Color.Black, block.BackColor)
         Assert.Equal({80, 4900}, {block.HealthValue, game.GameTimer.Interval})
+
+        ' Haste 10 at level 3 takes 4% off each block's interval, once.
+        Tick(game.GameTimer)
+        Assert.Equal({480, 480, 500}, {block.DamageTimer.Interval, Forms.NewGame.InGameBlocks.Last().DamageTimer.Interval, game.myFireRate})
         QuitGame(game)
     End Sub
 
@@ -57,6 +63,7 @@ Public Class GameTests
         game.deathAvoided = 2
         Tick(Forms.NewGame.DeathTime)
         Assert.Equal("Death Avoided: 2", game.newResults.lblModeBonus.Text)
+        Assert.Equal("Percentage Bonus: 20%", game.newResults.lblPercent.Text)
         Assert.False(Forms.NewGame.DeathTime.Enabled)
         Assert.Equal(500, game.myHealthValue)
         game.Close()
@@ -159,13 +166,18 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub StopEndsTheFiringThatAPressOnABlockStarted()
+    Public Sub PauseAndStopEndTheFiringThatAPressOnABlockStarted()
         Dim game = StartGame("Survival")
         Tick(game.GameTimer)
         Dim block = Forms.NewGame.InGameBlocks.Last()
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(block, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Dim press = Sub() GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(block, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        press()
         Assert.True(block.DamageTimer.Enabled)
 
+        Forms.NewGame.newStats.btnPause.PerformClick()
+        Assert.False(block.DamageTimer.Enabled)
+        Forms.NewGame.newStats.btnPause.PerformClick()
+        press()
         Forms.NewGame.newStats.btnStop.PerformClick()
 
         Assert.False(block.DamageTimer.Enabled)

@@ -28,4 +28,25 @@ Public Class ShopTests
         game.Close()
     End Sub
 
+    <Fact>
+    Public Sub PurchaseThenConfirmBuysOnceAndTheNextBuyAsksAgain()
+        Dim game = Forms.MainForm
+        game.Show()
+        game.myCoins = 100
+        Dim shop = Forms.Shop
+        shop.Show()
+        shop.cmbCategory.SelectedItem = "Consumable"
+        shop.lbItems.SelectedItem = "Potion"
+
+        shop.btnPurchase.PerformClick()
+        Assert.Equal("Confirm?", shop.btnPurchase.Text)
+        AnswerNextMessageBox()
+        shop.btnPurchase.PerformClick()
+
+        Assert.Equal(86, game.myCoins)
+        Assert.Equal("Purchase", shop.btnPurchase.Text)
+        shop.Close()
+        game.Close()
+    End Sub
+
 End Class
