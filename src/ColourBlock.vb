@@ -164,7 +164,7 @@ Public Class ColourBlock
                 DealingTimer.Enabled = False
 
                 'Give player what is due
-                Levelling.WieldReward(Level)
+                Levelling.YieldReward(Level)
 
                 'Update values
                 NewGame.newStats.UpdateValues()

@@ -77,7 +77,7 @@ Public Class Levelling
                 MainForm.myMaxExp = 43790
             Case 20
                 MainForm.myHealthMax += 15
-                ' Level 20 is the last case. Current exp is zeroed here, and WieldReward grants no
+                ' Level 20 is the last case. Current exp is zeroed here, and YieldReward grants no
                 ' exp at this level, so exp stays at 0 of 1.
                 MainForm.myMaxExp = 1
                 MainForm.myCurrentExp = 0
@@ -90,7 +90,7 @@ Public Class Levelling
     ''' a level outside 1 to 20, all three values stay 0, and Next(0, 0) returns 0, so nothing is
     ''' added.
     ''' </summary>
-    Public Shared Sub WieldReward(ByVal level As Int32)
+    Public Shared Sub YieldReward(ByVal level As Int32)
 
         Dim coinReward As Int32
         Dim expReward As Int32
