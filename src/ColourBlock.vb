@@ -248,15 +248,15 @@ Public Class ColourBlock
         'Just in case an update has been met.
         'Hate this because in the future it will be unaccurate but for the amount of updates it makes little difference
         'But when trying to launch it is possible
-        Dim hasteForHaste As Decimal
+        Dim hasteFraction As Decimal
         Dim hastePercentage As Decimal
 
         ' Each block scales its own interval from the stored myFireRate, which stays as it is, so
         ' haste applies once however many blocks load. Haste 10 at level 5 gives 2.4 percent:
         ' 500 ms becomes 488.
         MainForm.hastePercent = MainForm.myHaste / MainForm.myLevel * 1.2
-        hasteForHaste = MainForm.hastePercent / 100
-        hastePercentage = 1 - hasteForHaste
+        hasteFraction = MainForm.hastePercent / 100
+        hastePercentage = 1 - hasteFraction
         Dim fireRate As Integer = MainForm.myFireRate * hastePercentage
 
         ' Timer.Interval throws unless the value is at least 1, so the fire rate must stay

@@ -9,14 +9,14 @@ Public Class ExperienceBar
             ' Recurse so a large surplus can raise several levels.
             UpdateValues()
         Else
-            NewGame.newStats.lblLevel.Text = CStr(MainForm.myLevel)
+            NewGame.newStats.lblLevel.Text = MainForm.myLevel
 
             ' Maximum goes first: ProgressBar rejects a Value above Maximum.
             Experience.Maximum = MainForm.myMaxExp
             Experience.Value = MainForm.myCurrentExp
 
-            lblValue.Text = CStr(MainForm.myCurrentExp)
-            lblMax.Text = CStr(MainForm.myMaxExp)
+            lblValue.Text = MainForm.myCurrentExp
+            lblMax.Text = MainForm.myMaxExp
         End If
     End Sub
 End Class

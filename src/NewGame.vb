@@ -238,10 +238,8 @@ Public Class NewGame
         End Select
 
         Dim randomGenerator As New Random()
-        Dim maxValue_X As Integer = blockMaxRight
-        Dim maxValue_Y As Integer = blockMaxBottom
-        Dim xRand As Integer = randomGenerator.Next(0, maxValue_X)
-        Dim yRand As Integer = randomGenerator.Next(0, maxValue_Y)
+        Dim xRand As Integer = randomGenerator.Next(0, blockMaxRight)
+        Dim yRand As Integer = randomGenerator.Next(0, blockMaxBottom)
         newBlock.Location = New Point(xRand, yRand)
 
         InGameBlocks.Add(newBlock)
@@ -261,10 +259,8 @@ Public Class NewGame
         newBlock.BackColor = Color.Black
 
         Dim randomGenerator As New Random()
-        Dim maxValue_X As Integer = blockMaxRight
-        Dim maxValue_Y As Integer = blockMaxBottom
-        Dim xRand As Integer = randomGenerator.Next(0, maxValue_X)
-        Dim yRand As Integer = randomGenerator.Next(0, maxValue_Y)
+        Dim xRand As Integer = randomGenerator.Next(0, blockMaxRight)
+        Dim yRand As Integer = randomGenerator.Next(0, blockMaxBottom)
         newBlock.Location = New Point(xRand, yRand)
 
         InGameBlocks.Add(newBlock)
